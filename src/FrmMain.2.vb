@@ -857,6 +857,16 @@ Partial Public Class FrmMain
         Return 1
 
     End Function
+    ''' <summary>
+    ''' Puts the message text into hexout as UTF-8, as read_set decodes it, and returns how many
+    ''' bytes it put there: at most the 101 that hexout holds.
+    ''' </summary>
+    Function code(ByVal text As String) As Integer
+        Dim bytes() As Byte = System.Text.Encoding.UTF8.GetBytes(text)
+        Dim n As Integer = Math.Min(bytes.Length, hexout.Length)
+        Array.Copy(bytes, hexout, n)
+        Return n
+    End Function
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Steps by 10 and stops at exactly 100. The bar must be reset to 0 before Timer2 starts,
         ' or the equality is never met.
