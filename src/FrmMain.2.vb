@@ -27,6 +27,62 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
+    Private Sub ButScan_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButScan.Click
+        ComboBox1.Items.Clear()
+        ComboBox1.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+    End Sub
+
+    ''' <summary>
+    ''' Opens the port named in ComboBox1, or closes it when it is open. A port that can't be opened
+    ''' gives a message and stays closed; the button then says what a click will do.
+    ''' </summary>
+    Private Sub ButOpen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButOpen.Click
+        Try
+            If SerialPort1.IsOpen = True Then
+                SerialPort1.Close()
+            Else
+                SerialPort1.PortName = ComboBox1.Text
+                SerialPort1.Open()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        ButOpen.Text = If(SerialPort1.IsOpen, "CLOSE", "OPEN")
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Try
+            If SerialPort1.IsOpen = True Then
+                UARTx_BUF_LEN = 0
+                SerialPort1.WriteLine("AT+SET=READ" & vbCrLf)
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Receives by polling, since Mono never raises DataReceived: what the port holds goes into
+    ''' UARTx_BUF at UARTx_BUF_LEN, within its 1025 bytes. RX_TIMEOUT counts the ticks with none.
+    ''' </summary>
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        Dim n As Integer = 0
+        Try
+            If SerialPort1.IsOpen = True Then
+                n = Math.Min(SerialPort1.BytesToRead, UARTx_BUF.Length - UARTx_BUF_LEN)
+                If n > 0 Then n = SerialPort1.Read(UARTx_BUF, UARTx_BUF_LEN, n)
+            End If
+        Catch ex As Exception
+            n = 0
+        End Try
+        If n > 0 Then
+            UARTx_BUF_LEN = UARTx_BUF_LEN + n
+            RX_TIMEOUT = 0
+        Else
+            RX_TIMEOUT = RX_TIMEOUT + 1
+        End If
+    End Sub
+
     Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         start_language()
         ' Receive state is reset before any frame arrives, so the first Timer1 tick sees an empty
@@ -867,7 +923,7 @@ Partial Public Class FrmMain
         Array.Copy(bytes, hexout, n)
         Return n
     End Function
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' Steps by 10 and stops at exactly 100. The bar must be reset to 0 before Timer2 starts,
         ' or the equality is never met.
         save_stu.Value = save_stu.Value + 10
