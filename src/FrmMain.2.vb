@@ -180,11 +180,11 @@ Partial Public Class FrmMain
     End Sub
 
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         start_language()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         start_language()
     End Sub
 
@@ -934,7 +934,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         RichTextBox1.Clear()
     End Sub
 
@@ -949,7 +949,7 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Try
             If SerialPort1.IsOpen = True Then
                 SerialPort1.WriteLine("L" & vbCrLf)
@@ -959,7 +959,7 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Try
             If SerialPort1.IsOpen = True Then
                 SerialPort1.WriteLine("R" & vbCrLf)

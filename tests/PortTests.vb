@@ -98,4 +98,15 @@ Public Class PortTests
         End Using
     End Sub
 
+    <Fact>
+    Sub RotatorButtonsSendLAndR()
+        Using form = Shown()
+            OpenPort(form)
+            form.Button11.PerformClick()
+            form.Button12.PerformClick()
+            Assert.True(Pump(Function() DeviceSaid().Split({vbLf}, StringSplitOptions.None).Contains("R")), "R not received")
+            Assert.Contains("L", DeviceSaid().Split({vbLf}, StringSplitOptions.None))
+        End Using
+    End Sub
+
 End Class
