@@ -54,7 +54,7 @@ Public Class PortTests
             ReadSettings(form)
             form.TextBox1.Text = "N0CALL"
             form.ComboBox12.SelectedIndex = 9
-            form.TextBox11.Text = "héllo 你好"
+            form.TextBox11.Text = StrDup(40, "你"c) ' 120 bytes of UTF-8; the block keeps 60
             form.Button5.PerformClick()
             Assert.True(Pump(Function() form.RichTextBox1.Text.Contains("+SET:OK")), "no answer to Write")
             Assert.True(Pump(Function() form.save_stu.Value = 100), "progress bar short of full")
@@ -64,7 +64,7 @@ Public Class PortTests
             ReadSettings(form)
             Assert.Equal("N0CALL", form.TextBox1.Text)
             Assert.Equal("9", form.ComboBox12.Text)
-            Assert.Equal("héllo 你好", form.TextBox11.Text.TrimEnd(ChrW(0)))
+            Assert.Equal(StrDup(20, "你"c), form.TextBox11.Text)
         End Using
     End Sub
 
