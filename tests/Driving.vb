@@ -42,6 +42,7 @@ Module Driving
 
     Sub OpenPort(ByVal form As FrmMain)
         form.ButScan.PerformClick()
+        Assert.Contains(Port, form.ComboBox1.Items.Cast(Of String)())
         form.ComboBox1.SelectedItem = Port
         form.ButOpen.PerformClick()
         Assert.True(form.SerialPort1.IsOpen)
