@@ -6,7 +6,8 @@ Partial Public Class FrmMain
         Try
             If SerialPort1.IsOpen = True Then
                 ' Write_setup fills CPU_BUF from the form. Any exception in it, such as Asc on an
-                ' empty single-character box, ends up in the Catch below, and nothing is sent.
+                ' empty single-character box, ends up in the Catch below, which shows it, and nothing
+                ' is sent.
                 If Write_setup() = 0 Then Exit Sub
                 Dim es As String = "AT+SET=WRITE"
                 For i = 0 To Len(es) - 1
@@ -23,7 +24,7 @@ Partial Public Class FrmMain
 
             End If
         Catch ex As Exception
-
+            MsgBox("Write Err: " & ex.Message)
         End Try
     End Sub
 
@@ -57,7 +58,7 @@ Partial Public Class FrmMain
                 SerialPort1.WriteLine("AT+SET=READ" & vbCrLf)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -572,7 +573,7 @@ Partial Public Class FrmMain
                 Timer2.Start()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -945,7 +946,7 @@ Partial Public Class FrmMain
                 SerialPort1.WriteLine("AT+TX=ON" & vbCrLf)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -955,7 +956,7 @@ Partial Public Class FrmMain
                 SerialPort1.WriteLine("L" & vbCrLf)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -965,7 +966,7 @@ Partial Public Class FrmMain
                 SerialPort1.WriteLine("R" & vbCrLf)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

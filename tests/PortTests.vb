@@ -69,7 +69,7 @@ Public Class PortTests
     End Sub
 
     <Fact>
-    Sub WriteWithoutCallsignSendsNothing()
+    Sub WriteWithoutCallsignOrSymbolGivesAMessageAndSendsNothing()
         Dim block = ValidBlock()
         File.WriteAllBytes(BlockFile, block)
         Using form = Shown()
@@ -78,6 +78,9 @@ Public Class PortTests
             form.TextBox1.Text = ""
             form.TextBox8.Text = "99"
             Assert.True(ClosingMessageBox(Sub() form.Button5.PerformClick()))
+            form.TextBox1.Text = "N0CALL"
+            form.TextBox14.Text = ""
+            Assert.True(ClosingMessageBox(Sub() form.Button5.PerformClick()), "no message for an empty symbol")
             Pump(Function() False, 0.5)
             Assert.Equal(block, File.ReadAllBytes(BlockFile))
         End Using
