@@ -99,7 +99,6 @@ Partial Public Class FrmMain
     ''' read_txt(8, 5) returns at most 6 characters, which matches write_txt(8, ..., 6).
     ''' </summary>
     Function read_txt(ByVal add As Integer, ByVal len As Integer) As String
-        Dim tstr As String
         Dim chn As Integer
         temp = ""
         For i = 0 To len
@@ -259,7 +258,6 @@ Partial Public Class FrmMain
 
     End Sub
     Function read_set() As Integer
-        Dim temp As String
         Dim num As Long
         Dim amount As Integer
         Dim tnum As Long
@@ -579,7 +577,6 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim i As Integer
         ' The timer stays stopped while a frame is handled. MsgBox in read_set runs a modal loop
         ' that would otherwise let another tick handle the same buffer.
         Timer1.Stop()
@@ -599,7 +596,6 @@ Partial Public Class FrmMain
             RX_TIMEOUT = 0
             UARTx_BUF_LEN = 0
             UARTx_BUF(0) = 0
-            UARTx_BUSY = 0
             UARTx_BUSY = 0
         End If
         Timer1.Start()
