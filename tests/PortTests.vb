@@ -1,4 +1,4 @@
-' Jobs on the serial line (3 to 7 and 9), against the stand-in tracker.
+' What goes over the serial line, against the stand-in tracker.
 Public Class PortTests
 
     <Fact>

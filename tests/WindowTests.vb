@@ -1,4 +1,4 @@
-' Jobs that need no port: the start (1), the language (2) and CLEAN (8).
+' What needs no port: the start, the language and CLEAN.
 Public Class WindowTests
 
     <Fact>
